@@ -4,6 +4,7 @@
 set -e
 cd "$(dirname "$0")"
 dotnet build src/App.vbproj
+[ -f src/App_Data/Documents.db ] || sqlite3 src/App_Data/Documents.db < src/App_Data/Documents.sql
 web=$PWD/src
 run=$(mktemp -d)
 chmod 755 "$run"

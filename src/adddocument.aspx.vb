@@ -26,4 +26,43 @@ Partial Public Class hosts_documents_adddocument
     Protected SaveChangesButton As LinkButton
     Protected HiddenDocumentName As TextBox
     Protected HiddenDescription As TextBox
+
+    ' Stores the chosen document with its File Name and Description, then closes the dialog.
+    Private Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
+        If AsyncUpload1.UploadedFiles.Count = 0 Then
+            ShowMessage("Please choose a document to upload.")
+            Return
+        End If
+        If DocumentName.Text.Trim() = "" Then
+            ShowMessage("Please enter a File Name.")
+            Return
+        End If
+
+        Dim data As New MemoryStream()
+        AsyncUpload1.UploadedFiles(0).InputStream.CopyTo(data)
+        Dim settings = ConfigurationManager.ConnectionStrings("Documents")
+        Using connection = DbProviderFactories.GetFactory(settings.ProviderName).CreateConnection()
+            connection.ConnectionString = settings.ConnectionString
+            connection.Open()
+            Using command = connection.CreateCommand()
+                command.CommandText = "INSERT INTO Documents (FileName, Description, FileData) VALUES (@FileName, @Description, @FileData)"
+                AddParameter(command, "@FileName", DocumentName.Text)
+                AddParameter(command, "@Description", Description.Text)
+                AddParameter(command, "@FileData", data.ToArray())
+                command.ExecuteNonQuery()
+            End Using
+        End Using
+        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "close", "Cancel_Clicked();", True)
+    End Sub
+
+    Private Shared Sub AddParameter(command As DbCommand, name As String, value As Object)
+        Dim parameter = command.CreateParameter()
+        parameter.ParameterName = name
+        parameter.Value = value
+        command.Parameters.Add(parameter)
+    End Sub
+
+    Private Sub ShowMessage(text As String)
+        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "message", "alert('" & text & "');", True)
+    End Sub
 End Class
