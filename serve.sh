@@ -31,7 +31,7 @@ http {
 }
 CONF
 trap 'kill $(jobs -p) 2>/dev/null; wait; rm -rf "$run"' EXIT
-trap exit INT TERM
+trap 'exit 0' INT TERM
 fastcgi-mono-server4 /applications=/:"$web"/ /socket=tcp:127.0.0.1:9000 &
 nginx -c "$run/nginx.conf" &
 wait
